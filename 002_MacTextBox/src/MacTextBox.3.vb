@@ -7,15 +7,15 @@ Partial Public Class MacTextBox
 
     Public Delegate Sub Text_ChangedEventHandler(ByVal e As String)
 
-    Private Sub MacTextBox_FontChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MacTextBox_FontChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FontChanged
         TextBox1.Font = Me.Font
     End Sub
 
-    Private Sub MacTextBox_ForeColorChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MacTextBox_ForeColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ForeColorChanged
         TextBox1.ForeColor = Me.ForeColor
     End Sub
 
-    Private Sub MacTextBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub MacTextBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim Img As New Bitmap(Me.Width, Me.Height)
         Dim Canvas As Graphics = Graphics.FromImage(Img)
         DrawLinks(Canvas)
@@ -33,16 +33,16 @@ Partial Public Class MacTextBox
         TextBox1.Width = Me.Width - 10 - 10
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         RaiseEvent Text_Changed(TextBox1.Text)
     End Sub
 
-    Private Sub MacTextBox_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MacTextBox_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' The painted border fills exactly rows 0 to 21, so any other height is reset to 22.
         Me.Height = 22
     End Sub
 
-    Private Sub MacTextBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MacTextBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
