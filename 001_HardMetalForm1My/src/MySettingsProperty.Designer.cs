@@ -5,9 +5,9 @@ namespace HardMetalForm1.My {
     [global::Microsoft.VisualBasic.CompilerServices.StandardModuleAttribute()]
     internal sealed class MySettingsProperty {
         [global::System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")]
-        internal static global::HardMetalForm1.My.MySettings Settings {
+        internal static global::MacTextBox.My.MySettings Settings {
             get {
-                return global::HardMetalForm1.My.MySettings.Default;
+                return global::MacTextBox.My.MySettings.Default;
             }
         }
     }
