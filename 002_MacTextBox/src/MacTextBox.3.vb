@@ -21,13 +21,21 @@ Partial Public Class MacTextBox
         DrawLinks(Canvas)
         ' The middle strips span x 15 to Width-16, leaving 15 pixels on each side for DrawLinks
         ' and DrawRechts. At width 100 they are 70 wide.
-        Canvas.FillRectangle(New SolidBrush(ColorTranslator.FromHtml("#848484")), New Rectangle(15, 0, Me.Width - 30, 1))
-        Canvas.FillRectangle(New SolidBrush(ColorTranslator.FromHtml("#d8d8d8")), New Rectangle(15, 1, Me.Width - 30, 1))
-        Canvas.FillRectangle(New SolidBrush(ColorTranslator.FromHtml("#fafafa")), New Rectangle(15, 2, Me.Width - 30, 1))
-        Canvas.FillRectangle(New SolidBrush(ColorTranslator.FromHtml("#ffffff")), New Rectangle(15, 3, Me.Width - 30, 18))
-        Canvas.FillRectangle(New SolidBrush(ColorTranslator.FromHtml("#e1e1e1")), New Rectangle(15, 21, Me.Width - 30, 1))
+        Dim Brush As New SolidBrush(ColorTranslator.FromHtml("#848484"))
+        Canvas.FillRectangle(Brush, New Rectangle(15, 0, Me.Width - 30, 1))
+        Brush.Color = ColorTranslator.FromHtml("#d8d8d8")
+        Canvas.FillRectangle(Brush, New Rectangle(15, 1, Me.Width - 30, 1))
+        Brush.Color = ColorTranslator.FromHtml("#fafafa")
+        Canvas.FillRectangle(Brush, New Rectangle(15, 2, Me.Width - 30, 1))
+        Brush.Color = ColorTranslator.FromHtml("#ffffff")
+        Canvas.FillRectangle(Brush, New Rectangle(15, 3, Me.Width - 30, 18))
+        Brush.Color = ColorTranslator.FromHtml("#e1e1e1")
+        Canvas.FillRectangle(Brush, New Rectangle(15, 21, Me.Width - 30, 1))
+        Brush.Dispose()
         DrawRechts(Canvas)
+        Canvas.Dispose()
         e.Graphics.DrawImage(Img, 0, 0)
+        Img.Dispose()
         TextBox1.Location = New Point(10, 5)
         ' This keeps a 10-pixel margin on both sides, so width 100 gives an 80-wide box.
         TextBox1.Width = Me.Width - 10 - 10
