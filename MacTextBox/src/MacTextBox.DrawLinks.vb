@@ -1,9 +1,4 @@
-Imports System.ComponentModel.Design
-Imports System.ComponentModel.Design.Serialization
-Imports System.CodeDom
-
 Partial Public Class MacTextBox
-    Inherits UserControl
 
 #Region "private methods"
 

@@ -1,5 +1,4 @@
 Partial Public Class MacTextBox
-    Inherits System.Windows.Forms.UserControl
 #Region "Draw"
     '------------------------------Draw the mac rect
     Private Sub DrawRechts(ByVal gr As Graphics)
